@@ -6,7 +6,7 @@
 ''' </summary>
 Public Class Form1
     Private Ini As INIFile.INIFile
-    Private ftp As New Utilities.FTP.FTPclient("ftp.giftlists.example:21", "listuser", "<ftp-password>")
+    Private ftp As New Utilities.FTP.FTPclient(System.Configuration.ConfigurationManager.AppSettings("FtpServer"), "listuser", "<ftp-password>")
     Public uploadname As String
 
     ''' <summary>
@@ -45,10 +45,10 @@ Public Class Form1
 
         INIFile.INIFile.SetValue("Settings", "Name", txtName.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Settings", "Colour", GetHexColor(txtColour.BackColor), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
-        ' The font is written as "name, size, style=N", where N is the numeric FontStyle. The
-        ' designer default gives "Mistral, 14.25, style=0". FontConverter reads this string back
-        ' in Open and Form1_Load.
-        INIFile.INIFile.SetValue("Settings", "Font", txtColour.Font.Name & ", " & txtColour.Font.Size & ", style=" & txtColour.Font.Style, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
+        ' The font is written by FontConverter as "name, size with unit, style=Styles". The
+        ' designer default gives "Mistral, 14.25pt". FontConverter reads this string back in Open
+        ' and Form1_Load.
+        INIFile.INIFile.SetValue("Settings", "Font", New FontConverter().ConvertToString(txtColour.Font), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Settings", "Font Colour", GetHexColor(txtColour.ForeColor), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 1", "Name", txtItem1.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         ' Here the Picture key holds the remote name of the uploaded copy, for example
@@ -323,7 +323,7 @@ Public Class Form1
             System.IO.File.AppendAllText(SaveFileDialog1.FileName, "[Settings]" & vbCrLf & "Name=" & vbCrLf & "Colour=" & vbCrLf & "Font=" & vbCrLf & "Font Colour=" & vbCrLf & "[Item 1]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 2]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 3]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 4]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 5]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 6]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 7]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 8]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 9]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 10]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=")
             INIFile.INIFile.SetValue("Settings", "Name", txtName.Text, SaveFileDialog1.FileName)
             INIFile.INIFile.SetValue("Settings", "Colour", GetHexColor(txtColour.BackColor), SaveFileDialog1.FileName)
-            INIFile.INIFile.SetValue("Settings", "Font", txtColour.Font.Name & ", " & txtColour.Font.Size & ", style=" & txtColour.Font.Style, SaveFileDialog1.FileName)
+            INIFile.INIFile.SetValue("Settings", "Font", New FontConverter().ConvertToString(txtColour.Font), SaveFileDialog1.FileName)
             INIFile.INIFile.SetValue("Settings", "Font Colour", GetHexColor(txtColour.ForeColor), SaveFileDialog1.FileName)
             INIFile.INIFile.SetValue("Item 1", "Name", txtItem1.Text, SaveFileDialog1.FileName)
             ' Save keeps the local picture path as typed. A saved list therefore points at files
