@@ -5,11 +5,16 @@
 Module Dialogs
 
     Public Sub Answer(ByVal answerDialog As Action(Of Form))
+        Answer(Of Form)(answerDialog)
+    End Sub
+
+    ''' <summary>Answers the newest modal dialog of this type once it opens.</summary>
+    Public Sub Answer(Of T As Form)(ByVal answerDialog As Action(Of T))
         Dim Timer As New Timer With {.Interval = 200}
         AddHandler Timer.Tick, Sub()
-                                   Dim Newest As Form = Nothing
+                                   Dim Newest As T = Nothing
                                    For Each Dialog As Form In Application.OpenForms
-                                       If Dialog.Modal AndAlso Dialog.Visible Then Newest = Dialog
+                                       If TypeOf Dialog Is T AndAlso Dialog.Modal AndAlso Dialog.Visible Then Newest = Dialog
                                    Next
                                    If Newest IsNot Nothing Then
                                        Timer.Dispose()
