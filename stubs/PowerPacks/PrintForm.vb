@@ -28,7 +28,11 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             Dim document As New PrintDocument()
             document.DocumentName = DocumentName
             document.PrinterSettings = PrinterSettings
-            AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs) e.Graphics.DrawImage(image, e.MarginBounds.Location)
+            ' A form larger than the page is scaled down to fit it.
+            AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs)
+                                               Dim scale As Single = Math.Min(1, Math.Min(e.MarginBounds.Width / image.Width, e.MarginBounds.Height / image.Height))
+                                               e.Graphics.DrawImage(image, e.MarginBounds.X, e.MarginBounds.Y, image.Width * scale, image.Height * scale)
+                                           End Sub
             If PrintAction = PrintAction.PrintToPreview Then
                 Using preview As New PrintPreviewDialog()
                     preview.Document = document
