@@ -15,7 +15,7 @@ if [ -z "${DISPLAY:-}" ]; then
     pgrep -x openbox >/dev/null || openbox >/dev/null 2>&1 &
 fi
 pgrep -x cupsd >/dev/null || cupsd
-wait_for "lpstat -r"
+wait_for "lpstat -r | grep -qx 'scheduler is running'"
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null
 lpadmin -d PDF
 export FTP_ROOT=${FTP_ROOT:-/tmp/christmaslist-ftp}
