@@ -33,10 +33,7 @@ Public Class ListTests
     <Fact>
     Public Sub CancelledSaveWritesNothing()
         Dim List As String = IO.Path.Combine(NewFolder(), "ann.clst")
-        Dialogs.Answer(Sub(Dialog)
-                           Dialogs.Find(Of ComboBox)(Dialog, Function(Box) Box.DropDownStyle = ComboBoxStyle.DropDown).Text = List
-                           Dialogs.Press(Dialog, "Cancel")
-                       End Sub)
+        Dialogs.Answer(Sub(Dialog) Dialogs.ChooseFile(Dialog, List, "Cancel"))
         Dialogs.Click(Main.btnSave)
         Assert.False(IO.File.Exists(List))
     End Sub
