@@ -18,10 +18,11 @@ Namespace Utilities.FTP
 
         ''' <summary>
         ''' Sends the local file in binary mode as targetFilename on the server and returns True.
-        ''' A failure throws.
+        ''' A failure throws. The name is escaped, so a "#" or "?" in it stays part of it; a
+        ''' backslash stays a folder separator.
         ''' </summary>
         Public Function Upload(ByVal localFilename As String, ByVal targetFilename As String) As Boolean
-            Dim Request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://" & Hostname & "/" & targetFilename)
+            Dim Request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://" & Hostname & "/" & Uri.EscapeDataString(targetFilename).Replace("%5C", "/"))
             Request.Method = System.Net.WebRequestMethods.Ftp.UploadFile
             Request.UseBinary = True
             Request.Credentials = New System.Net.NetworkCredential(Username, Password)

@@ -8,7 +8,7 @@ Public Class sharelist
     ''' Builds the same address as Load; keep the two in step.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        share.Navigate("http://www.giftlists.example/christmaslist/share.aspx?u=http://www.giftlists.example/christmaslist/viewer.aspx?file=" & Form1.uploadname & ".clst&t=" & Form1.txtName.Text & " Christmas list " & My.Computer.Clock.LocalTime.Year)
+        share.Navigate("http://www.giftlists.example/christmaslist/share.aspx?u=http://www.giftlists.example/christmaslist/viewer.aspx?file=" & Uri.EscapeDataString(Form1.uploadname & ".clst") & "&t=" & Uri.EscapeDataString(Form1.txtName.Text & " Christmas list " & My.Computer.Clock.LocalTime.Year))
     End Sub
 
     ''' <summary>
@@ -16,6 +16,6 @@ Public Class sharelist
     ''' from Form1 when the window opens.
     ''' </summary>
     Private Sub sharelist_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        share.Navigate("http://www.giftlists.example/christmaslist/share.aspx?u=http://www.giftlists.example/christmaslist/viewer.aspx?file=" & Form1.uploadname & ".clst&t=" & Form1.txtName.Text & " Christmas list " & My.Computer.Clock.LocalTime.Year)
+        share.Navigate("http://www.giftlists.example/christmaslist/share.aspx?u=http://www.giftlists.example/christmaslist/viewer.aspx?file=" & Uri.EscapeDataString(Form1.uploadname & ".clst") & "&t=" & Uri.EscapeDataString(Form1.txtName.Text & " Christmas list " & My.Computer.Clock.LocalTime.Year))
     End Sub
 End Class
