@@ -27,20 +27,20 @@ Public Class Form1
         ' already exists.
         System.IO.File.AppendAllText(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst", "[Settings]" & vbCrLf & "Name=" & vbCrLf & "Colour=" & vbCrLf & "Font=" & vbCrLf & "Font Colour=" & vbCrLf & "[Item 1]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 2]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 3]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 4]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 5]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 6]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 7]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 8]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 9]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=" & vbCrLf & "[Item 10]" & vbCrLf & "Name=" & vbCrLf & "Picture=" & vbCrLf & "Notes=")
 
-        ' Every picture box must hold the path of an existing file. An empty or missing path makes
-        ' CopyFile throw, and then nothing is uploaded. CopyFile without overwrite also throws if
-        ' the target name is already in Temp. Each copy is named picN.jpg whatever the source
-        ' format is.
-        My.Computer.FileSystem.CopyFile(txtPicture1.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic1.jpg")
-        My.Computer.FileSystem.CopyFile(txtPicture2.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic2.jpg")
-        My.Computer.FileSystem.CopyFile(txtPicture3.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic3.jpg")
-        My.Computer.FileSystem.CopyFile(txtPicture4.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic4.jpg")
-        My.Computer.FileSystem.CopyFile(txtPicture5.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic5.jpg")
-        My.Computer.FileSystem.CopyFile(txtPicture6.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic6.jpg")
-        My.Computer.FileSystem.CopyFile(txtPicture7.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic7.jpg")
-        My.Computer.FileSystem.CopyFile(txtPicture8.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic8.jpg")
-        My.Computer.FileSystem.CopyFile(txtPicture9.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic9.jpg")
-        My.Computer.FileSystem.CopyFile(txtPicture10.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic10.jpg")
+        ' A picture box left empty is skipped here and in the uploads and deletes below, and its
+        ' Picture key stays empty. A missing file makes CopyFile throw, and then nothing is
+        ' uploaded. CopyFile without overwrite also throws if the target name is already in Temp.
+        ' Each copy is named picN.jpg whatever the source format is.
+        If txtPicture1.Text <> "" Then My.Computer.FileSystem.CopyFile(txtPicture1.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic1.jpg")
+        If txtPicture2.Text <> "" Then My.Computer.FileSystem.CopyFile(txtPicture2.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic2.jpg")
+        If txtPicture3.Text <> "" Then My.Computer.FileSystem.CopyFile(txtPicture3.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic3.jpg")
+        If txtPicture4.Text <> "" Then My.Computer.FileSystem.CopyFile(txtPicture4.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic4.jpg")
+        If txtPicture5.Text <> "" Then My.Computer.FileSystem.CopyFile(txtPicture5.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic5.jpg")
+        If txtPicture6.Text <> "" Then My.Computer.FileSystem.CopyFile(txtPicture6.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic6.jpg")
+        If txtPicture7.Text <> "" Then My.Computer.FileSystem.CopyFile(txtPicture7.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic7.jpg")
+        If txtPicture8.Text <> "" Then My.Computer.FileSystem.CopyFile(txtPicture8.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic8.jpg")
+        If txtPicture9.Text <> "" Then My.Computer.FileSystem.CopyFile(txtPicture9.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic9.jpg")
+        If txtPicture10.Text <> "" Then My.Computer.FileSystem.CopyFile(txtPicture10.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic10.jpg")
 
 
         INIFile.INIFile.SetValue("Settings", "Name", txtName.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
@@ -53,64 +53,64 @@ Public Class Form1
         INIFile.INIFile.SetValue("Item 1", "Name", txtItem1.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         ' Here the Picture key holds the remote name of the uploaded copy, for example
         ' "\Ann979..._pic1.jpg". Save stores the local path from the text box instead.
-        INIFile.INIFile.SetValue("Item 1", "Picture", uploadname & "pic1.jpg", My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
+        INIFile.INIFile.SetValue("Item 1", "Picture", If(txtPicture1.Text = "", "", uploadname & "pic1.jpg"), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 1", "Notes", txtNotes1.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 2", "Name", txtItem2.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
-        INIFile.INIFile.SetValue("Item 2", "Picture", uploadname & "pic2.jpg", My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
+        INIFile.INIFile.SetValue("Item 2", "Picture", If(txtPicture2.Text = "", "", uploadname & "pic2.jpg"), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 2", "Notes", txtNotes2.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 3", "Name", txtItem3.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
-        INIFile.INIFile.SetValue("Item 3", "Picture", uploadname & "pic3.jpg", My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
+        INIFile.INIFile.SetValue("Item 3", "Picture", If(txtPicture3.Text = "", "", uploadname & "pic3.jpg"), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 3", "Notes", txtNotes3.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 4", "Name", txtItem4.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
-        INIFile.INIFile.SetValue("Item 4", "Picture", uploadname & "pic4.jpg", My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
+        INIFile.INIFile.SetValue("Item 4", "Picture", If(txtPicture4.Text = "", "", uploadname & "pic4.jpg"), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 4", "Notes", txtNotes4.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 5", "Name", txtItem5.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
-        INIFile.INIFile.SetValue("Item 5", "Picture", uploadname & "pic5.jpg", My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
+        INIFile.INIFile.SetValue("Item 5", "Picture", If(txtPicture5.Text = "", "", uploadname & "pic5.jpg"), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 5", "Notes", txtNotes5.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 6", "Name", txtItem6.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
-        INIFile.INIFile.SetValue("Item 6", "Picture", uploadname & "pic6.jpg", My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
+        INIFile.INIFile.SetValue("Item 6", "Picture", If(txtPicture6.Text = "", "", uploadname & "pic6.jpg"), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 6", "Notes", txtNotes6.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 7", "Name", txtItem7.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
-        INIFile.INIFile.SetValue("Item 7", "Picture", uploadname & "pic7.jpg", My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
+        INIFile.INIFile.SetValue("Item 7", "Picture", If(txtPicture7.Text = "", "", uploadname & "pic7.jpg"), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 7", "Notes", txtNotes7.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 8", "Name", txtItem8.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
-        INIFile.INIFile.SetValue("Item 8", "Picture", uploadname & "pic8.jpg", My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
+        INIFile.INIFile.SetValue("Item 8", "Picture", If(txtPicture8.Text = "", "", uploadname & "pic8.jpg"), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 8", "Notes", txtNotes8.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 9", "Name", txtItem9.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
-        INIFile.INIFile.SetValue("Item 9", "Picture", uploadname & "pic9.jpg", My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
+        INIFile.INIFile.SetValue("Item 9", "Picture", If(txtPicture9.Text = "", "", uploadname & "pic9.jpg"), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 9", "Notes", txtNotes9.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 10", "Name", txtItem10.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
-        INIFile.INIFile.SetValue("Item 10", "Picture", uploadname & "pic10.jpg", My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
+        INIFile.INIFile.SetValue("Item 10", "Picture", If(txtPicture10.Text = "", "", uploadname & "pic10.jpg"), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 10", "Notes", txtNotes10.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
 
-        ' The list file goes up first, then the ten pictures. The remote names match the Picture
-        ' keys written above.
+        ' The list file goes up first, then the pictures that were copied. The remote names match
+        ' the Picture keys written above.
         ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst", uploadname & ".clst")
-        ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic1.jpg", uploadname & "pic1.jpg")
-        ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic2.jpg", uploadname & "pic2.jpg")
-        ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic3.jpg", uploadname & "pic3.jpg")
-        ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic4.jpg", uploadname & "pic4.jpg")
-        ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic5.jpg", uploadname & "pic5.jpg")
-        ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic6.jpg", uploadname & "pic6.jpg")
-        ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic7.jpg", uploadname & "pic7.jpg")
-        ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic8.jpg", uploadname & "pic8.jpg")
-        ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic9.jpg", uploadname & "pic9.jpg")
-        ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic10.jpg", uploadname & "pic10.jpg")
+        If txtPicture1.Text <> "" Then ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic1.jpg", uploadname & "pic1.jpg")
+        If txtPicture2.Text <> "" Then ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic2.jpg", uploadname & "pic2.jpg")
+        If txtPicture3.Text <> "" Then ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic3.jpg", uploadname & "pic3.jpg")
+        If txtPicture4.Text <> "" Then ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic4.jpg", uploadname & "pic4.jpg")
+        If txtPicture5.Text <> "" Then ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic5.jpg", uploadname & "pic5.jpg")
+        If txtPicture6.Text <> "" Then ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic6.jpg", uploadname & "pic6.jpg")
+        If txtPicture7.Text <> "" Then ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic7.jpg", uploadname & "pic7.jpg")
+        If txtPicture8.Text <> "" Then ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic8.jpg", uploadname & "pic8.jpg")
+        If txtPicture9.Text <> "" Then ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic9.jpg", uploadname & "pic9.jpg")
+        If txtPicture10.Text <> "" Then ftp.Upload(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic10.jpg", uploadname & "pic10.jpg")
 
         ' These deletes run only after every upload has returned. If an upload throws, the Temp
         ' copies stay and the share dialog is not shown.
         My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
 
-        My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic1.jpg")
-        My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic2.jpg")
-        My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic3.jpg")
-        My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic4.jpg")
-        My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic5.jpg")
-        My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic6.jpg")
-        My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic7.jpg")
-        My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic8.jpg")
-        My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic9.jpg")
-        My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic10.jpg")
+        If txtPicture1.Text <> "" Then My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic1.jpg")
+        If txtPicture2.Text <> "" Then My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic2.jpg")
+        If txtPicture3.Text <> "" Then My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic3.jpg")
+        If txtPicture4.Text <> "" Then My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic4.jpg")
+        If txtPicture5.Text <> "" Then My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic5.jpg")
+        If txtPicture6.Text <> "" Then My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic6.jpg")
+        If txtPicture7.Text <> "" Then My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic7.jpg")
+        If txtPicture8.Text <> "" Then My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic8.jpg")
+        If txtPicture9.Text <> "" Then My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic9.jpg")
+        If txtPicture10.Text <> "" Then My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & "pic10.jpg")
 
         ' The share dialog opens only after all uploads and deletes have finished. It is modal, so
         ' the form waits until it closes.

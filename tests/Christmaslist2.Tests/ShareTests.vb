@@ -42,8 +42,24 @@ Public Class ShareTests
     End Sub
 
     <Fact>
-    Public Sub ShareWithAnEmptyPictureBoxThrowsBeforeAnyUpload()
-        Main.txtName.Text = "Bob" & IO.Path.GetFileName(NewFolder()).Replace(".", "")
+    Public Sub ShareSkipsEmptyPictureBoxesAndAMissingPictureThrowsBeforeAnyUpload()
+        Dim Folder As String = NewFolder()
+        Main.txtName.Text = "Bob & Co #" & IO.Path.GetFileName(Folder).Replace(".", "")
+        Dim Picture As String = IO.Path.Combine(Folder, "bike.png")
+        IO.File.WriteAllText(Picture, "bike")
+        Main.txtPicture2.Text = Picture
+        Dialogs.Answer(Sub(Dialog) Dialogs.Press(Dialog, "Close"))
+        Dialogs.Click(Main.btnShare)
+        Assert.False(IO.File.Exists(My.Computer.FileSystem.SpecialDirectories.Temp & Main.uploadname & ".clst"))
+        Assert.Equal("bike", Text.Encoding.UTF8.GetString(Download(Main.uploadname & "pic2.jpg")))
+        Assert.Throws(Of Net.WebException)(Sub() Download(Main.uploadname & "pic1.jpg"))
+        Dim List As String = IO.Path.Combine(Folder, "shared.clst")
+        IO.File.WriteAllBytes(List, Download(Main.uploadname & ".clst"))
+        Assert.Equal(Main.txtName.Text, INIFile.INIFile.GetValue("Settings", "Name", List))
+        Assert.Equal("", INIFile.INIFile.GetValue("Item 1", "Picture", List))
+
+        Main.txtName.Text &= "x"
+        Main.txtPicture1.Text = IO.Path.Combine(Folder, "missing.png")
         Assert.ThrowsAny(Of Exception)(Sub() Dialogs.Click(Main.btnShare))
         Assert.Throws(Of Net.WebException)(Sub() Download(Main.uploadname & ".clst"))
     End Sub
@@ -52,7 +68,7 @@ Public Class ShareTests
     Private Shared Function Download(ByVal Name As String) As Byte()
         Using Client As New Net.WebClient()
             Client.Credentials = New Net.NetworkCredential("listuser", "<ftp-password>")
-            Return Client.DownloadData("ftp://" & Configuration.ConfigurationManager.AppSettings("FtpServer") & "/" & Name.TrimStart("\"c))
+            Return Client.DownloadData("ftp://" & Configuration.ConfigurationManager.AppSettings("FtpServer") & "/" & Uri.EscapeDataString(Name.TrimStart("\"c)))
         End Using
     End Function
 
