@@ -16,11 +16,12 @@ Public Class Form1
     ''' </summary>
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShare.Click
 
-        ' Hour - 5 is worked out before the & joins, so it is a whole number from -5 to 18, and no
-        ' part is zero-padded. For example, "Ann" at GMT 14:07:09 starts "\Ann979". The leading
-        ' backslash joins the name onto the Temp folder path, and the same string is the remote
-        ' file name, so the local and remote names always match.
-        uploadname = "\" & txtName.Text & My.Computer.Clock.GmtTime.Hour - 5 & My.Computer.Clock.GmtTime.Minute & My.Computer.Clock.GmtTime.Second & My.Computer.Clock.GmtTime.Month & My.Computer.Clock.GmtTime.Day & My.Computer.Clock.GmtTime.Year & "_"
+        ' Hour - 5 is a whole number from -5 to 18. Every part but the year is padded to two
+        ' digits, so different times, to the second, never give the same name. For example, "Ann"
+        ' at GMT 14:07:09 on 15 December 2026 gives "\Ann09070912152026_". The leading backslash
+        ' joins the name onto the Temp folder path, and the same string is the remote file name,
+        ' so the local and remote names always match.
+        uploadname = "\" & txtName.Text & (My.Computer.Clock.GmtTime.Hour - 5).ToString("00") & My.Computer.Clock.GmtTime.Minute.ToString("00") & My.Computer.Clock.GmtTime.Second.ToString("00") & My.Computer.Clock.GmtTime.Month.ToString("00") & My.Computer.Clock.GmtTime.Day.ToString("00") & My.Computer.Clock.GmtTime.Year & "_"
 
         ' This writes every section and key with empty values before any SetValue call, in the
         ' same layout btnSave_Click writes. AppendAllText creates the file, or appends if the name
@@ -52,7 +53,7 @@ Public Class Form1
         INIFile.INIFile.SetValue("Settings", "Font Colour", GetHexColor(txtColour.ForeColor), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 1", "Name", txtItem1.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         ' Here the Picture key holds the remote name of the uploaded copy, for example
-        ' "\Ann979..._pic1.jpg". Save stores the local path from the text box instead.
+        ' "\Ann09070912152026_pic1.jpg". Save stores the local path from the text box instead.
         INIFile.INIFile.SetValue("Item 1", "Picture", If(txtPicture1.Text = "", "", uploadname & "pic1.jpg"), My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 1", "Notes", txtNotes1.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
         INIFile.INIFile.SetValue("Item 2", "Name", txtItem2.Text, My.Computer.FileSystem.SpecialDirectories.Temp & uploadname & ".clst")
