@@ -194,74 +194,83 @@ Public Class Form1
 
     Private Sub btnBrowse1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse1.Click
 
-        ' The dialog's result is not checked, and all ten Browse buttons share OpenFileDialog1.
-        ' After a cancel, FileName still holds the last file picked for any item, or an empty
-        ' string before the first pick, and that value goes into the box.
-        OpenFileDialog1.ShowDialog()
-        txtPicture1.Text = OpenFileDialog1.FileName
+        ' All ten Browse buttons share OpenFileDialog1, so the box takes FileName only on OK. After
+        ' a cancel, FileName still holds the last file picked for any item, and the box is kept.
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            txtPicture1.Text = OpenFileDialog1.FileName
+        End If
 
     End Sub
 
     Private Sub btnBrowse2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse2.Click
 
-        OpenFileDialog1.ShowDialog()
-        txtPicture2.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            txtPicture2.Text = OpenFileDialog1.FileName
+        End If
 
     End Sub
 
     Private Sub btnBrowse3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse3.Click
 
-        OpenFileDialog1.ShowDialog()
-        txtPicture3.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            txtPicture3.Text = OpenFileDialog1.FileName
+        End If
 
     End Sub
 
     Private Sub btnBrowse4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse4.Click
 
-        OpenFileDialog1.ShowDialog()
-        txtPicture4.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            txtPicture4.Text = OpenFileDialog1.FileName
+        End If
 
     End Sub
 
     Private Sub btnBrowse5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse5.Click
 
-        OpenFileDialog1.ShowDialog()
-        txtPicture5.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            txtPicture5.Text = OpenFileDialog1.FileName
+        End If
 
     End Sub
 
     Private Sub btnBrowse6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse6.Click
 
-        OpenFileDialog1.ShowDialog()
-        txtPicture6.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            txtPicture6.Text = OpenFileDialog1.FileName
+        End If
 
     End Sub
 
     Private Sub btnBrowse7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse7.Click
 
-        OpenFileDialog1.ShowDialog()
-        txtPicture7.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            txtPicture7.Text = OpenFileDialog1.FileName
+        End If
 
     End Sub
 
     Private Sub btnBrowse8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse8.Click
 
-        OpenFileDialog1.ShowDialog()
-        txtPicture8.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            txtPicture8.Text = OpenFileDialog1.FileName
+        End If
 
     End Sub
 
     Private Sub btnBrowse9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse9.Click
 
-        OpenFileDialog1.ShowDialog()
-        txtPicture9.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            txtPicture9.Text = OpenFileDialog1.FileName
+        End If
 
     End Sub
 
     Private Sub btnBrowse10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse10.Click
 
-        OpenFileDialog1.ShowDialog()
-        txtPicture10.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            txtPicture10.Text = OpenFileDialog1.FileName
+        End If
 
     End Sub
 

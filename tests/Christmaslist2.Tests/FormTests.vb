@@ -41,16 +41,17 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub BrowseFillsThePictureAndCancelKeepsTheLastFile()
+    Public Sub BrowseFillsThePictureAndCancelKeepsTheBox()
         Dim Picture As String = IO.Path.Combine(NewFolder(), "tree.png")
         IO.File.WriteAllText(Picture, "")
         Dialogs.Answer(Sub(Dialog) Dialogs.ChooseFile(Dialog, Picture, "Open"))
         Main.btnBrowse1.PerformClick()
         Assert.Equal(Picture, Main.txtPicture1.Text)
 
+        Main.txtPicture10.Text = "star.png"
         Dialogs.Answer(Sub(Dialog) Dialogs.Press(Dialog, "Cancel"))
         Main.btnBrowse10.PerformClick()
-        Assert.Equal(Picture, Main.txtPicture10.Text)
+        Assert.Equal("star.png", Main.txtPicture10.Text)
     End Sub
 
     <Fact>
