@@ -44,6 +44,7 @@ Public Class ShareTests
     <Fact>
     Public Sub ShareSkipsEmptyPictureBoxesAndAMissingPictureThrowsBeforeAnyUpload()
         Dim Folder As String = NewFolder()
+        Dialogs.Click(Main.btnNew)
         Main.txtName.Text = "Bob & Co #" & IO.Path.GetFileName(Folder).Replace(".", "")
         Dim Picture As String = IO.Path.Combine(Folder, "bike.png")
         IO.File.WriteAllText(Picture, "bike")
