@@ -10,11 +10,9 @@ Public Class Form1
     Public uploadname As String
 
     ''' <summary>
-    ''' Despite its name, this handler runs for btnShare. PictureBox2 is handled by
-    ''' PictureBox2_Click_1. It copies, writes, uploads and deletes in that order, and every step
-    ''' uses the same uploadname.
+    ''' Copies, writes, uploads and deletes in that order, and every step uses the same uploadname.
     ''' </summary>
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShare.Click
+    Private Sub btnShare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShare.Click
 
         ' Hour - 5 is a whole number from -5 to 18. Every part but the year is padded to two
         ' digits, so different times, to the second, never give the same name. For example, "Ann"
@@ -120,17 +118,13 @@ Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' Despite the name, this handler runs for btnPrint. PictureBox3 is handled by
-    ''' PictureBox3_Click_1.
-    ''' </summary>
-    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
 
         print.ShowDialog()
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColour.Click
+    Private Sub btnColour_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnColour.Click
 
         ColorDialog1.Color = txtColour.BackColor
         ColorDialog1.ShowDialog()
@@ -139,7 +133,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         ' Font and colour are preset from the preview, so cancelling the dialog leaves both
         ' unchanged when they are copied back below.
@@ -151,7 +145,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
+    Private Sub txtName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
 
         ' The preview caption uses the local year, for example "Ann's Christmas list " followed by
         ' the year. The share file name uses GMT instead.
@@ -174,13 +168,13 @@ Public Class Form1
         Me.Close()
     End Sub
 
-    Private Sub PictureBox3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
+    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
 
         Me.WindowState = FormWindowState.Minimized
 
     End Sub
 
-    Private Sub PictureBox2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
 
         ' This switches only between Normal and Maximized. When the form is minimised, nothing
         ' changes. Setting WindowState in code works even though MaximizeBox is False.
