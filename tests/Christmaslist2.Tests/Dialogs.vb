@@ -64,8 +64,9 @@ End Module
 
 ''' <summary>
 ''' Shows the main window through its default instance, as print and sharelist reach it, and
-''' closes it after the test. Under the test runner Form1_Load reads the runner's first argument
-''' as a list file, which holds no list, so the tests set what they check themselves.
+''' closes it after the test. Form1_Load reads the first command-line argument as a list file:
+''' the runner's, which holds no list, or, after the start test, that test's list. So the tests
+''' set what they check themselves.
 ''' </summary>
 Public MustInherit Class MainWindow
     Implements IDisposable
